@@ -1,4 +1,4 @@
-Partial Public Class Form1
+Partial Public NotInheritable Class SplashScreen1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>

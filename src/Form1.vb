@@ -62,7 +62,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
         ' Keeps the amount between 1 and 10. The purchase message appears only when the value went
         ' above 10.
         If NumericUpDown1.Value < 1 Then

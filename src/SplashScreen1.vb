@@ -7,7 +7,7 @@ Partial Public NotInheritable Class SplashScreen1
     ''' <summary>
     ''' Swaps the label for the button; once hidden, the label receives no further clicks.
     ''' </summary>
-    Private Sub Label28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label28.Click
         Label28.Visible = False
         Button2.Visible = True
     End Sub
