@@ -44,25 +44,25 @@ Partial Public NotInheritable Class SplashScreen1
     Private Sub CopyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem.Click
         If ke1 = 1 Then
             Dim link As String = RichTextBox1.Text
-            My.Computer.Clipboard.SetText(link)
+            If link <> "" Then My.Computer.Clipboard.SetText(link)
         ElseIf ke2 = 1 Then
             Dim link As String = RichTextBox3.Text
-            My.Computer.Clipboard.SetText(link)
+            If link <> "" Then My.Computer.Clipboard.SetText(link)
         ElseIf ke3 = 1 Then
             Dim link As String = RichTextBox4.Text
-            My.Computer.Clipboard.SetText(link)
+            If link <> "" Then My.Computer.Clipboard.SetText(link)
         ElseIf ke4 = 1 Then
             Dim link As String = RichTextBox5.Text
-            My.Computer.Clipboard.SetText(link)
+            If link <> "" Then My.Computer.Clipboard.SetText(link)
         ElseIf ke5 = 1 Then
             Dim link As String = RichTextBox2.Text
-            My.Computer.Clipboard.SetText(link)
+            If link <> "" Then My.Computer.Clipboard.SetText(link)
         ElseIf ke6 = 1 Then
             Dim link As String = RichTextBox6.Text
-            My.Computer.Clipboard.SetText(link)
+            If link <> "" Then My.Computer.Clipboard.SetText(link)
         ElseIf ke7 = 1 Then
             Dim link As String = RichTextBox7.Text
-            My.Computer.Clipboard.SetText(link)
+            If link <> "" Then My.Computer.Clipboard.SetText(link)
         End If
     End Sub
     ''' <summary>

@@ -137,6 +137,10 @@ Public Class JobTests
         Raise(splash.RichTextBox3, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
         splash.CopyToolStripMenuItem.PerformClick()
         Assert.Equal("RichTextBox3", Clipboard.GetText())
+        splash.RichTextBox1.Clear()
+        Raise(splash.RichTextBox1, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+        splash.CopyToolStripMenuItem.PerformClick()
+        Assert.Equal("RichTextBox3", Clipboard.GetText())
     End Sub
 
     <Fact>
