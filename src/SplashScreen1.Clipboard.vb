@@ -151,26 +151,19 @@ Partial Public NotInheritable Class SplashScreen1
         If ke1 = 1 Then
             ' If the clipboard holds no text, GetText returns an empty string, so pasting then
             ' clears the box.
-            Dim link As String = My.Computer.Clipboard.GetText()
-            RichTextBox1.Text = link
+            RichTextBox1.Text = My.Computer.Clipboard.GetText()
         ElseIf ke2 = 1 Then
-            Dim link As String = My.Computer.Clipboard.GetText()
-            RichTextBox3.Text = link
+            RichTextBox3.Text = My.Computer.Clipboard.GetText()
         ElseIf ke3 = 1 Then
-            Dim link As String = My.Computer.Clipboard.GetText()
-            RichTextBox4.Text = link
+            RichTextBox4.Text = My.Computer.Clipboard.GetText()
         ElseIf ke4 = 1 Then
-            Dim link As String = My.Computer.Clipboard.GetText()
-            RichTextBox5.Text = link
+            RichTextBox5.Text = My.Computer.Clipboard.GetText()
         ElseIf ke5 = 1 Then
-            Dim link As String = My.Computer.Clipboard.GetText()
-            RichTextBox2.Text = link
+            RichTextBox2.Text = My.Computer.Clipboard.GetText()
         ElseIf ke6 = 1 Then
-            Dim link As String = My.Computer.Clipboard.GetText()
-            RichTextBox6.Text = link
+            RichTextBox6.Text = My.Computer.Clipboard.GetText()
         ElseIf ke7 = 1 Then
-            Dim link As String = My.Computer.Clipboard.GetText()
-            RichTextBox7.Text = link
+            RichTextBox7.Text = My.Computer.Clipboard.GetText()
         End If
     End Sub
 #End Region

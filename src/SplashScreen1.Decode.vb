@@ -101,23 +101,12 @@ Partial Public NotInheritable Class SplashScreen1
                 ' count minus one. Example: a 120-character file needs 1, 1, 9 there. Because only
                 ' three digits are used, an accepted file has at most 1000 characters.
                 TRUEnum = 100 * comp(3) + 10 * comp(4) + comp(5)
-                Dim counter As Integer
-
-                counter = 0
-
                 ' The ranges in testar order are: last digit 4-8, the one before it 6-9, the third
                 ' from the end 0-5, the fourth from the end any digit. At the front, digit 2 may
                 ' be any digit, digit 1 must be 6-9 and digit 0 must be 0-5. VB's And evaluates
                 ' every operand, so all comparisons run even after one fails; none of them can
                 ' throw.
                 If testar(0) >= 4 And testar(0) < 9 And testar(1) >= 6 And testar(1) < 10 And testar(2) >= 0 And testar(2) < 6 And testar(3) >= 0 And testar(3) < 10 And testar(4) >= 0 And testar(4) < 10 And testar(5) >= 6 And testar(5) < 10 And testar(6) >= 0 And testar(6) < 6 And TRUEnum = length01 Then
-
-                    counter = 1
-
-                End If
-
-                ' counter is 1 only when every check above passed.
-                If counter = 1 Then
 
                     Dim owo As Integer
 
@@ -160,18 +149,14 @@ Partial Public NotInheritable Class SplashScreen1
 
                     Next
 
-                    Dim T01 As Integer
-
-                    T01 = str01
-
-                    ' e01 has T01 + 1 slots. Only slots 0 to T01 - 1 are filled; the last keeps
-                    ' the default Char.
-                    Dim e01(T01) As Char
+                    ' e01 has str01 + 1 slots. Only slots 0 to str01 - 1 are filled; the last
+                    ' keeps the default Char.
+                    Dim e01(str01) As Char
 
 
                     ' Character i01 uses test01 slots 4 * i01 - 4 to 4 * i01 - 1. Example: the
                     ' third character reads slots 8 to 11.
-                    For i01 = 1 To T01
+                    For i01 = 1 To str01
 
                         Dim num07 As Integer
 
@@ -555,13 +540,10 @@ Partial Public NotInheritable Class SplashScreen1
 
                     Next
 
-                    ' T01 is reused as the character count of whichever entry is being decoded.
-                    T01 = str02
-
-                    Dim ff02(T01) As Char
+                    Dim ff02(str02) As Char
 
 
-                    For i02 = 1 To T01
+                    For i02 = 1 To str02
 
                         Dim num02 As Integer
 
@@ -927,12 +909,10 @@ Partial Public NotInheritable Class SplashScreen1
 
                     Next
 
-                    T01 = str03
-
-                    Dim gg03(T01) As Char
+                    Dim gg03(str03) As Char
 
 
-                    For i03 = 1 To T01
+                    For i03 = 1 To str03
 
                         Dim num03 As Integer
 
@@ -1288,23 +1268,16 @@ Partial Public NotInheritable Class SplashScreen1
 
                     Dim test04(4 * str04) As Integer
 
-                    Dim u04 As Integer
-
-                    ' u04 is the last index filled; test04 itself has one slot more.
-                    u04 = 4 * str04 - 1
-
-                    For i04 = 0 To u04
+                    For i04 = 0 To 4 * str04 - 1
 
                         test04(i04) = comp(i04 + 20 + str01 * 4 + str02 * 4 + str03 * 4)
 
                     Next
 
-                    T01 = str04
-
                     ' hh04 has str04 + 1 slots; only the first str04 are filled.
-                    Dim hh04(T01) As Char
+                    Dim hh04(str04) As Char
 
-                    For i04 = 1 To T01
+                    For i04 = 1 To str04
 
                         Dim num04 As Integer
 
