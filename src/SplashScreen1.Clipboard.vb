@@ -43,26 +43,26 @@ Partial Public NotInheritable Class SplashScreen1
     ''' </summary>
     Private Sub CopyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem.Click
         If ke1 = 1 Then
-            Dim link As String = RichTextBox1.Text
-            If link <> "" Then My.Computer.Clipboard.SetText(link)
+            Dim boxText As String = RichTextBox1.Text
+            If boxText <> "" Then My.Computer.Clipboard.SetText(boxText)
         ElseIf ke2 = 1 Then
-            Dim link As String = RichTextBox3.Text
-            If link <> "" Then My.Computer.Clipboard.SetText(link)
+            Dim boxText As String = RichTextBox3.Text
+            If boxText <> "" Then My.Computer.Clipboard.SetText(boxText)
         ElseIf ke3 = 1 Then
-            Dim link As String = RichTextBox4.Text
-            If link <> "" Then My.Computer.Clipboard.SetText(link)
+            Dim boxText As String = RichTextBox4.Text
+            If boxText <> "" Then My.Computer.Clipboard.SetText(boxText)
         ElseIf ke4 = 1 Then
-            Dim link As String = RichTextBox5.Text
-            If link <> "" Then My.Computer.Clipboard.SetText(link)
+            Dim boxText As String = RichTextBox5.Text
+            If boxText <> "" Then My.Computer.Clipboard.SetText(boxText)
         ElseIf ke5 = 1 Then
-            Dim link As String = RichTextBox2.Text
-            If link <> "" Then My.Computer.Clipboard.SetText(link)
+            Dim boxText As String = RichTextBox2.Text
+            If boxText <> "" Then My.Computer.Clipboard.SetText(boxText)
         ElseIf ke6 = 1 Then
-            Dim link As String = RichTextBox6.Text
-            If link <> "" Then My.Computer.Clipboard.SetText(link)
+            Dim boxText As String = RichTextBox6.Text
+            If boxText <> "" Then My.Computer.Clipboard.SetText(boxText)
         ElseIf ke7 = 1 Then
-            Dim link As String = RichTextBox7.Text
-            If link <> "" Then My.Computer.Clipboard.SetText(link)
+            Dim boxText As String = RichTextBox7.Text
+            If boxText <> "" Then My.Computer.Clipboard.SetText(boxText)
         End If
     End Sub
     ''' <summary>
