@@ -5,7 +5,7 @@ Partial Public NotInheritable Class SplashScreen1
     Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 
-    Dim cpo01 As Integer
+    Dim fileChosen As Integer
     Private Sub Label28_Click_1(sender As Object, e As EventArgs) Handles Label28.Click
 
     End Sub
@@ -18,10 +18,10 @@ Partial Public NotInheritable Class SplashScreen1
             OpenFileDialog1.ShowDialog()
             TextBox8.Text = OpenFileDialog1.FileName
 
-            ' An empty path leaves cpo01 unchanged; nothing here sets it back.
+            ' An empty path leaves fileChosen unchanged; nothing here sets it back.
             If (TextBox8.Text.Length) = 0 Then
             Else
-                cpo01 = 1
+                fileChosen = 1
             End If
         Catch ex As Exception
         End Try

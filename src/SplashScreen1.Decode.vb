@@ -10,21 +10,21 @@ Partial Public NotInheritable Class SplashScreen1
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         'This is for decoding stufff -_-_-_-_-_-_-_-_-_-_-_-_-_-_-_-_-_-_-_-_-_-_-_-_-
         Try
-            ' Decoding runs only when cpo01 is 1; any other value makes the click do nothing.
-            If cpo01 = 1 Then
+            ' Decoding runs only when fileChosen is 1; any other value makes the click do nothing.
+            If fileChosen = 1 Then
 
-                Dim I As String
+                Dim fileText As String
 
                 ' The whole file is read as text from the path typed in TextBox8. A missing or
                 ' unreadable file throws here, and the empty Catch at the end swallows it.
-                I = My.Computer.FileSystem.ReadAllText(TextBox8.Text)
+                fileText = My.Computer.FileSystem.ReadAllText(TextBox8.Text)
 
                 Dim length01 As Integer
 
                 ' length01 is one less than the character count, so the loop below never converts
                 ' the file's last character and comp(length01) stays 0. An empty file gives -1;
                 ' comp is then empty and the first header read throws.
-                length01 = I.Length - 1
+                length01 = fileText.Length - 1
 
                 ' comp(length01) declares length01 + 1 slots, indices 0 to length01, one per
                 ' character of the file.
@@ -35,43 +35,43 @@ Partial Public NotInheritable Class SplashScreen1
                 ' Every later read relies on comp holding only 0-9.
                 For i01 = 0 To length01 - 1
 
-                    If I.Chars(i01) = "1" Then
+                    If fileText.Chars(i01) = "1" Then
 
                         comp(i01) = 1
 
-                    ElseIf I.Chars(i01) = "0" Then
+                    ElseIf fileText.Chars(i01) = "0" Then
 
                         comp(i01) = 0
 
-                    ElseIf I.Chars(i01) = "2" Then
+                    ElseIf fileText.Chars(i01) = "2" Then
 
                         comp(i01) = 2
 
-                    ElseIf I.Chars(i01) = "3" Then
+                    ElseIf fileText.Chars(i01) = "3" Then
 
                         comp(i01) = 3
 
-                    ElseIf I.Chars(i01) = "4" Then
+                    ElseIf fileText.Chars(i01) = "4" Then
 
                         comp(i01) = 4
 
-                    ElseIf I.Chars(i01) = "5" Then
+                    ElseIf fileText.Chars(i01) = "5" Then
 
                         comp(i01) = 5
 
-                    ElseIf I.Chars(i01) = "6" Then
+                    ElseIf fileText.Chars(i01) = "6" Then
 
                         comp(i01) = 6
 
-                    ElseIf I.Chars(i01) = "7" Then
+                    ElseIf fileText.Chars(i01) = "7" Then
 
                         comp(i01) = 7
 
-                    ElseIf I.Chars(i01) = "8" Then
+                    ElseIf fileText.Chars(i01) = "8" Then
 
                         comp(i01) = 8
 
-                    ElseIf I.Chars(i01) = "9" Then
+                    ElseIf fileText.Chars(i01) = "9" Then
 
                         comp(i01) = 9
 
@@ -80,37 +80,38 @@ Partial Public NotInheritable Class SplashScreen1
 
                 Next
 
-                ' testar(0) to testar(3) are the last four converted digits, taken from the end
-                ' backwards. testar(4) to testar(6) are digits 2, 1 and 0, also in reverse order.
-                Dim testar(7) As Integer
+                ' checkDigits(0) to checkDigits(3) are the last four converted digits, taken from
+                ' the end backwards. checkDigits(4) to checkDigits(6) are digits 2, 1 and 0, also in
+                ' reverse order.
+                Dim checkDigits(7) As Integer
 
                 ' Reading comp(length01 - 4) needs at least five characters in the file. A shorter
                 ' file throws here and the click ends silently.
-                testar(0) = comp(length01 - 1)
-                testar(1) = comp(length01 - 2)
-                testar(2) = comp(length01 - 3)
-                testar(3) = comp(length01 - 4)
-                testar(4) = comp(2)
-                testar(5) = comp(1)
-                testar(6) = comp(0)
+                checkDigits(0) = comp(length01 - 1)
+                checkDigits(1) = comp(length01 - 2)
+                checkDigits(2) = comp(length01 - 3)
+                checkDigits(3) = comp(length01 - 4)
+                checkDigits(4) = comp(2)
+                checkDigits(5) = comp(1)
+                checkDigits(6) = comp(0)
 
 
-                Dim TRUEnum As Integer
+                Dim storedLength As Integer
 
                 ' Digits 3, 4 and 5, read as one three-digit number, must equal the character
                 ' count minus one. Example: a 120-character file needs 1, 1, 9 there. Because only
                 ' three digits are used, an accepted file has at most 1000 characters.
-                TRUEnum = 100 * comp(3) + 10 * comp(4) + comp(5)
-                ' The ranges in testar order are: last digit 4-8, the one before it 6-9, the third
+                storedLength = 100 * comp(3) + 10 * comp(4) + comp(5)
+                ' The ranges in checkDigits order are: last digit 4-8, the one before it 6-9, the third
                 ' from the end 0-5, the fourth from the end any digit. At the front, digit 2 may
                 ' be any digit, digit 1 must be 6-9 and digit 0 must be 0-5. VB's And evaluates
                 ' every operand, so all comparisons run even after one fails; none of them can
                 ' throw.
-                If testar(0) >= 4 And testar(0) < 9 And testar(1) >= 6 And testar(1) < 10 And testar(2) >= 0 And testar(2) < 6 And testar(3) >= 0 And testar(3) < 10 And testar(4) >= 0 And testar(4) < 10 And testar(5) >= 6 And testar(5) < 10 And testar(6) >= 0 And testar(6) < 6 And TRUEnum = length01 Then
+                If checkDigits(0) >= 4 And checkDigits(0) < 9 And checkDigits(1) >= 6 And checkDigits(1) < 10 And checkDigits(2) >= 0 And checkDigits(2) < 6 And checkDigits(3) >= 0 And checkDigits(3) < 10 And checkDigits(4) >= 0 And checkDigits(4) < 10 And checkDigits(5) >= 6 And checkDigits(5) < 10 And checkDigits(6) >= 0 And checkDigits(6) < 6 And storedLength = length01 Then
 
-                    Dim owo As Integer
+                    Dim tens As Integer
 
-                    owo = 0
+                    tens = 0
 
                     ' The first entry's length is stored in digits 6 and 7. The tens digit is
                     ' remapped: 0-6 become 1-7, 7 becomes 1, 8 becomes 0 and 9 becomes 10. So 0
@@ -118,15 +119,15 @@ Partial Public NotInheritable Class SplashScreen1
                     ' comp holds only 0-9, exactly one branch always matches.
                     If comp(6) <> 8 And comp(6) <> 7 Then
 
-                        owo = comp(6) + 1
+                        tens = comp(6) + 1
 
                     ElseIf comp(6) = 7 Then
 
-                        owo = 1
+                        tens = 1
 
                     ElseIf comp(6) = 8 Then
 
-                        owo = 0
+                        tens = 0
 
                     End If
 
@@ -134,7 +135,7 @@ Partial Public NotInheritable Class SplashScreen1
 
                     ' Examples: digits 8, 5 give 0 * 10 + 5 = 5 characters; 0, 3 give 13; 9, 9
                     ' give 109.
-                    str01 = 10 * owo + comp(7)
+                    str01 = 10 * tens + comp(7)
 
                     ' Each character takes four digits. test01 has 4 * str01 + 1 slots, and only
                     ' the first 4 * str01 are filled. A length of 0 leaves both loops below empty.
@@ -501,7 +502,7 @@ Partial Public NotInheritable Class SplashScreen1
 
                     '  THIRD
 
-                    owo = 0
+                    tens = 0
 
                     ' The second entry's length digits are at 10 + 4 * str01 and 11 + 4 * str01.
                     ' The two digits right after the first entry's code digits, at 8 + 4 * str01
@@ -509,15 +510,15 @@ Partial Public NotInheritable Class SplashScreen1
                     ' first entry.
                     If comp(10 + str01 * 4) <> 8 And comp(10 + str01 * 4) <> 7 Then
 
-                        owo = comp(10 + str01 * 4) + 1
+                        tens = comp(10 + str01 * 4) + 1
 
                     ElseIf comp(10 + str01 * 4) = 7 Then
 
-                        owo = 1
+                        tens = 1
 
                     ElseIf comp(10 + str01 * 4) = 8 Then
 
-                        owo = 0
+                        tens = 0
 
                     End If
 
@@ -526,7 +527,7 @@ Partial Public NotInheritable Class SplashScreen1
 
                     ' Example: with str01 = 5, the length digits sit at positions 30 and 31 and
                     ' the code digits start at 32.
-                    str02 = 10 * owo + comp(11 + str01 * 4)
+                    str02 = 10 * tens + comp(11 + str01 * 4)
 
                     ' As with test01, the array has one slot more than the 4 * str02 digits copied
                     ' into it.
@@ -874,21 +875,21 @@ Partial Public NotInheritable Class SplashScreen1
 
                     '  forth
 
-                    owo = 0
+                    tens = 0
 
                     ' The third entry's length digits are at 14 + 4 * (str01 + str02). Again, the
                     ' two digits directly after the previous entry's code digits are not read.
                     If comp(14 + str01 * 4 + str02 * 4) <> 8 And comp(14 + str01 * 4 + str02 * 4) <> 7 Then
 
-                        owo = comp(14 + str01 * 4 + str02 * 4) + 1
+                        tens = comp(14 + str01 * 4 + str02 * 4) + 1
 
                     ElseIf comp(14 + str01 * 4 + str02 * 4) = 7 Then
 
-                        owo = 1
+                        tens = 1
 
                     ElseIf comp(14 + str01 * 4 + str02 * 4) = 8 Then
 
-                        owo = 0
+                        tens = 0
 
                     End If
 
@@ -897,7 +898,7 @@ Partial Public NotInheritable Class SplashScreen1
 
                     ' Example: str01 = 5 and str02 = 2 put the length digits at positions 42 and
                     ' 43 and the code digits from 44.
-                    str03 = 10 * owo + comp(15 + str01 * 4 + str02 * 4)
+                    str03 = 10 * tens + comp(15 + str01 * 4 + str02 * 4)
 
                     Dim test03(4 * str03) As Integer
 
@@ -1242,7 +1243,7 @@ Partial Public NotInheritable Class SplashScreen1
 
                     '  last
 
-                    owo = 0
+                    tens = 0
 
                     ' The fourth entry's length digits are at 18 + 4 * (str01 + str02 + str03),
                     ' and its code digits start at 20 + 4 * (str01 + str02 + str03). Example: with
@@ -1250,21 +1251,21 @@ Partial Public NotInheritable Class SplashScreen1
                     ' start at 60.
                     If comp(18 + str01 * 4 + str02 * 4 + str03 * 4) <> 8 And comp(18 + str01 * 4 + str02 * 4 + str03 * 4) <> 7 Then
 
-                        owo = comp(18 + str01 * 4 + str02 * 4 + str03 * 4) + 1
+                        tens = comp(18 + str01 * 4 + str02 * 4 + str03 * 4) + 1
 
                     ElseIf comp(18 + str01 * 4 + str02 * 4 + str03 * 4) = 7 Then
 
-                        owo = 1
+                        tens = 1
 
                     ElseIf comp(18 + str01 * 4 + str02 * 4 + str03 * 4) = 8 Then
 
-                        owo = 0
+                        tens = 0
 
                     End If
 
                     Dim str04 As Integer
 
-                    str04 = 10 * owo + comp(19 + str01 * 4 + str02 * 4 + str03 * 4)
+                    str04 = 10 * tens + comp(19 + str01 * 4 + str02 * 4 + str03 * 4)
 
                     Dim test04(4 * str04) As Integer
 

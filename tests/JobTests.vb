@@ -91,7 +91,7 @@ Public Class JobTests
     Public Sub Button4PutsTheChosenPathInTextBox8AndArmsDecoding()
         Dim splash = Chosen(Sample("bank.txt"))
         Assert.Equal(Sample("bank.txt"), splash.TextBox8.Text)
-        Assert.Equal(1, GetType(SplashScreen1).GetField("cpo01", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(splash))
+        Assert.Equal(1, GetType(SplashScreen1).GetField("fileChosen", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(splash))
     End Sub
 
     <Theory>
