@@ -12,7 +12,6 @@ Partial Public Class Form1
     ''' to automatic tips.
     ''' </summary>
     Private Sub Button2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.MouseEnter
-        'Option 1: no delay
         ToolTip1.Show("Convert Your Information to Safe Code", Button2)
     End Sub
 

@@ -500,8 +500,6 @@ Partial Public NotInheritable Class SplashScreen1
 
                     Next
 
-                    '  THIRD
-
                     tens = 0
 
                     ' The second entry's length digits are at 10 + 4 * str01 and 11 + 4 * str01.
@@ -873,8 +871,6 @@ Partial Public NotInheritable Class SplashScreen1
 
                     Next
 
-                    '  forth
-
                     tens = 0
 
                     ' The third entry's length digits are at 14 + 4 * (str01 + str02). Again, the
@@ -1240,8 +1236,6 @@ Partial Public NotInheritable Class SplashScreen1
 
                     Next
 
-
-                    '  last
 
                     tens = 0
 
