@@ -1,11 +1,10 @@
-Imports System.Security.Cryptography
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 
-#Region " Encrypt / Decrypt text with "
+#Region " Convert button hint "
 
     ''' <summary>
     ''' Show runs on each pointer entry and ignores the ToolTip's InitialDelay, which only applies
