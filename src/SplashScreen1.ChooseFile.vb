@@ -1,4 +1,3 @@
-Imports System.IO
 Partial Public NotInheritable Class SplashScreen1
     Inherits System.Windows.Forms.Form
 
